@@ -218,13 +218,12 @@ Partial Class Form1
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(291, 731)
+        Me.Button10.Location = New System.Drawing.Point(861, 401)
         Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(75, 23)
+        Me.Button10.Size = New System.Drawing.Size(10, 10)
         Me.Button10.TabIndex = 11
         Me.Button10.Text = "Button10"
         Me.Button10.UseVisualStyleBackColor = True
-        Me.Button10.Visible = False
         '
         'Label3
         '

@@ -50,7 +50,7 @@ Public Class Form1
         DataGridView2.Columns("rezervasyon_gun").DefaultCellStyle.Format = "MM/dd/yyyy HH:mm"
 
         Dim ipaddress As Net.IPHostEntry = Net.Dns.GetHostEntry(Net.Dns.GetHostName())
-        Label3.Text = "IP Adresiniz :" & ipaddress.AddressList(1).ToString()
+        Label3.Text = "IP Adresiniz :" & ipaddress.AddressList(ipaddress.AddressList.Length - 1).ToString()
 
 
         ' This places the form at the top right of the primary screen with a 20-pixel margin.
