@@ -218,7 +218,7 @@ Partial Class Form1
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(861, 401)
+        Me.Button10.Location = New System.Drawing.Point(877, 418)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(10, 10)
         Me.Button10.TabIndex = 11
