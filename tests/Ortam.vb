@@ -67,6 +67,20 @@ Friend Module Ortam
         Return kosul()
     End Function
 
+    ''' <summary>Sends a number as the caller-ID device does: one UDP datagram to port 5000.</summary>
+    Sub Gonder(numara As String)
+        Using istemci As New Net.Sockets.UdpClient()
+            Dim veri As Byte() = Text.Encoding.UTF8.GetBytes(numara)
+            istemci.Send(veri, veri.Length, "127.0.0.1", 5000)
+        End Using
+    End Sub
+
+    ''' <summary>Picks a grid's row as a mouse click does: the current cell moves, then MouseUp.</summary>
+    Sub Tikla(tablo As DataGridView, satir As Integer)
+        tablo.CurrentCell = tablo.Rows(satir).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Olay(tablo, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+    End Sub
+
     ''' <summary>Raises a control's protected event method (OnMouseUp, OnKeyUp ...), as a user's input does.</summary>
     Sub Olay(kontrol As Control, yontem As String, e As EventArgs)
         kontrol.GetType().GetMethod(yontem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(kontrol, {e})
