@@ -24,6 +24,9 @@ Friend Module Ortam
                 Directory.SetCurrentDirectory(klasor)
                 Vt(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "kayit.sql")) & hazirlik)
                 Dim f = Formlar()
+                ' An exception in a handler fails the test instead of waiting in Mono's error dialog.
+                Dim yakala As ThreadExceptionEventHandler = Sub(s, e) hata = If(hata, e.Exception)
+                AddHandler Application.ThreadException, yakala
                 Try
                     f.Form1.Show()
                     If kisitli Then
@@ -33,12 +36,17 @@ Friend Module Ortam
                     End If
                     govde()
                 Catch ex As Exception
-                    hata = ex
+                    hata = If(hata, ex)
                 Finally
                     f.Form1.Timer5.Enabled = False
                     f.Form7.Timer1.Enabled = False
                     f.Form7.Hide()
-                    f.Form1.Close()
+                    ' Application.OpenForms spans the threads: the test's forms close, all but the
+                    ' login window, whose closing would end the process.
+                    For Each acik As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                        If Not TypeOf acik Is Global.Transfer.Form7 Then acik.Close()
+                    Next
+                    RemoveHandler Application.ThreadException, yakala
                 End Try
             End Sub)
         parcacik.SetApartmentState(ApartmentState.STA)
