@@ -18,7 +18,7 @@ Public Class CagriTestleri
     End Sub
 
     <Fact>
-    Sub SuresiBitenHesaptaCagriAlinmaz_DurdurPortuBirakir()
+    Sub SuresiBitenHesaptaCagriAlinmaz_KapanistaPortBirakilir()
         Calistir("", Sub()
                          Dim f = Formlar()
                          f.Portdinle.TextBox3.Text = "1"
@@ -27,8 +27,8 @@ Public Class CagriTestleri
                          Assert.Equal(0, Vt("select * from cagrilar").Rows.Count)
                          ' The sockets bound on this machine: port 5000 is 1388 in hex.
                          Assert.Contains(":1388 ", IO.File.ReadAllText("/proc/net/udp"))
-                         f.Portdinle.Show()
-                         f.Portdinle.Button1.PerformClick()
+                         ' Closing the main window clicks Portdinle's Button1, which stops the listener.
+                         f.Form1.Close()
                          Assert.DoesNotContain(":1388 ", IO.File.ReadAllText("/proc/net/udp"))
                      End Sub)
     End Sub
