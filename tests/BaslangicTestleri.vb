@@ -25,8 +25,8 @@ Public Class BaslangicTestleri
         Calistir("with recursive n(i) as (select 1 union all select i + 1 from n where i < 220005) " &
                  "insert into cagrilar (cagri_no, cagri_tarih) select 'n' || i, '2026-01-01 10:00:00' from n;",
                  Sub()
-                     Assert.Equal({220000L, 6L}, Vt("select count(*), min(cagri_id) from cagrilar").Rows(0).ItemArray)
-                     Assert.Equal(700, Formlar().Form1.DataGridView1.Rows.Count)
-                 End Sub)
+                Assert.Equal({220000L, 6L}, Vt("select count(*), min(cagri_id) from cagrilar").Rows(0).ItemArray)
+                Assert.Equal(700, Formlar().Form1.DataGridView1.Rows.Count)
+            End Sub)
     End Sub
 End Class
