@@ -253,6 +253,7 @@ Public Class Form1
                 Label5.ForeColor = Color.Red
                 Label5.Text = "Kayıtlı Değil"
                 Button7.Text = "Müşteri Kaydet"
+                Label7.Text = "-"
             End If
         Else
             Label4.Text = ""

@@ -5,14 +5,18 @@ Public Class CagriTestleri
 
     <Fact>
     Sub GelenCagri_KaydedilirVeAnaPencereninBasindaGosterilir()
-        Calistir(Cagrilar, Sub()
+        Calistir(Cagrilar & "insert into musteriler (musteri_adsoyad, musteri_telefon) values ('Ali Veli', '0444');", Sub()
                 Dim f = Formlar()
+                ' The name of a customer picked before must not stay beside an unknown caller.
+                Tikla(f.Form1.DataGridView1, 0)
+                Assert.Equal("Ali Veli", f.Form1.Label7.Text)
                 Gonder("0555")
                 Assert.True(Bekle(Function() f.Form1.DataGridView1.Rows.Count = 4))
                 Assert.Equal("0555", f.Form1.DataGridView1.Rows(0).Cells("cagri_no").Value)
                 Assert.Equal("0555", f.Form1.TextBox3.Text)
                 Assert.Equal("3 kez aramış.", f.Form1.Label4.Text)
                 Assert.Equal("Kayıtlı Değil", f.Form1.Label5.Text)
+                Assert.Equal("-", f.Form1.Label7.Text)
                 Assert.Equal(3, Vt("select * from cagrilar where cagri_no = '0555'").Rows.Count)
             End Sub)
     End Sub
