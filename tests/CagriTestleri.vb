@@ -56,6 +56,9 @@ Public Class CagriTestleri
                 Assert.Equal("Kayıtlı Değil", f.Form1.Label5.Text)
                 Assert.Equal("Müşteri Kaydet", f.Form1.Button7.Text)
                 Assert.Equal("-", f.Form1.Label7.Text)
+                ' A double-click on the call opens a reservation for its number.
+                Olay(f.Form1.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+                Assert.Equal("0444", f.transfer.TextBox4.Text)
                 ' Numara Kopyala
                 f.Form1.Button6.PerformClick()
                 Assert.Equal("0444", Clipboard.GetText())
