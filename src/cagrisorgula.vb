@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class cagrisorgula
     Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OleDb.4.0;Data Source=kayit.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+    Dim tablocagrilar As New DataTable
 
     Private Sub cagrisorgula_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call cagrilistele()
@@ -20,9 +21,9 @@ Public Class cagrisorgula
         ' An empty box gives "%%", which lists every call, newest first.
         Dim ad As New OleDbDataAdapter("select top 1000 * from cagrilar where cagri_no like ? order by cagri_tarih desc", baglanti)
         ad.SelectCommand.Parameters.AddWithValue("?", "%" & TextBox1.Text & "%")
-        Dim tablo As New DataTable
-        ad.Fill(tablo)
-        DataGridView1.DataSource = tablo
+        tablocagrilar.Clear()
+        ad.Fill(tablocagrilar)
+        DataGridView1.DataSource = tablocagrilar
         baglanti.Close()
     End Sub
 End Class

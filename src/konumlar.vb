@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class konumlar
     Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OleDb.4.0;Data Source=kayit.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+    Dim tablokonumlar As New DataTable
 
     Private Sub konumlar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call konumlistele()
@@ -13,9 +14,9 @@ Public Class konumlar
     Private Sub konumlistele()
         baglanti.Open()
         Dim ad As New OleDbDataAdapter("select * from konumlar order by konum_adi", baglanti)
-        Dim tablo As New DataTable
-        ad.Fill(tablo)
-        DataGridView1.DataSource = tablo
+        tablokonumlar.Clear()
+        ad.Fill(tablokonumlar)
+        DataGridView1.DataSource = tablokonumlar
         baglanti.Close()
     End Sub
 

@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class rehber
     Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OleDb.4.0;Data Source=kayit.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+    Dim tablomusteriler As New DataTable
 
     Private Sub rehber_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Form1 compares the password it asks for with TextBox6.
@@ -25,9 +26,9 @@ Public Class rehber
         Dim ad As New OleDbDataAdapter("select musteri_adsoyad, musteri_telefon from musteriler where musteri_adsoyad like ? or musteri_telefon like ? order by musteri_adsoyad", baglanti)
         ad.SelectCommand.Parameters.AddWithValue("?", "%" & TextBox1.Text & "%")
         ad.SelectCommand.Parameters.AddWithValue("?", "%" & TextBox1.Text & "%")
-        Dim tablo As New DataTable
-        ad.Fill(tablo)
-        DataGridView1.DataSource = tablo
+        tablomusteriler.Clear()
+        ad.Fill(tablomusteriler)
+        DataGridView1.DataSource = tablomusteriler
         baglanti.Close()
     End Sub
 End Class
