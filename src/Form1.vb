@@ -378,6 +378,7 @@ Public Class Form1
                 Next
             Next
         Next
+        DataGridView2.Invalidate()
 
     End Sub
 
