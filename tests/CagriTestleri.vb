@@ -10,7 +10,7 @@ Public Class CagriTestleri
                 ' The name of a customer picked before must not stay beside an unknown caller.
                 Tikla(f.Form1.DataGridView1, 0)
                 Assert.Equal("Ali Veli", f.Form1.Label7.Text)
-                Gonder("0555")
+                ArayanNumara.Gonder("0555", 5000)
                 Assert.True(Bekle(Function() f.Form1.DataGridView1.Rows.Count = 4))
                 Assert.Equal("0555", f.Form1.DataGridView1.Rows(0).Cells("cagri_no").Value)
                 Assert.Equal("0555", f.Form1.TextBox3.Text)
@@ -26,7 +26,7 @@ Public Class CagriTestleri
         Calistir("", Sub()
                 Dim f = Formlar()
                 f.Portdinle.TextBox3.Text = "1"
-                Gonder("0555")
+                ArayanNumara.Gonder("0555", 5000)
                 Bekle(Function() False, 1000)
                 Assert.Equal(0, Vt("select * from cagrilar").Rows.Count)
                 ' The sockets bound on this machine: port 5000 is 1388 in hex.

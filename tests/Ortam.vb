@@ -75,14 +75,6 @@ Friend Module Ortam
         Return kosul()
     End Function
 
-    ''' <summary>Sends a number as the caller-ID device does: one UDP datagram to port 5000.</summary>
-    Sub Gonder(numara As String)
-        Using istemci As New Net.Sockets.UdpClient()
-            Dim veri As Byte() = Text.Encoding.UTF8.GetBytes(numara)
-            istemci.Send(veri, veri.Length, "127.0.0.1", 5000)
-        End Using
-    End Sub
-
     ''' <summary>Picks a grid's row as a mouse click does: the current cell moves, then MouseUp.</summary>
     Sub Tikla(tablo As DataGridView, satir As Integer)
         tablo.CurrentCell = tablo.Rows(satir).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
