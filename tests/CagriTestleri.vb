@@ -74,7 +74,7 @@ Public Class CagriTestleri
                 Assert.Equal({"0444", "0555", "0555"}, satirlar.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("cagri_no").Value))
                 f.cagrisorgula.TextBox1.Text = "55"
                 Assert.Equal({"0555", "0555"}, f.cagrisorgula.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("cagri_no").Value))
-                Assert.Equal({"Telefon No", "Tarih"}, f.cagrisorgula.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                Assert.Equal({"Telefon No", "Tarih"}, Basliklar(f.cagrisorgula.DataGridView1))
             End Sub)
     End Sub
 End Class

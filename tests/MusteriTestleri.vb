@@ -47,7 +47,7 @@ Public Class MusteriTestleri
                 f.rehber.TextBox1.Text = "Ayşe"
                 Assert.Equal(1, f.rehber.DataGridView1.Rows.Count)
                 Assert.Equal("0544", f.rehber.DataGridView1.Rows(0).Cells("musteri_telefon").Value)
-                Assert.Equal({"Ad Soyad", "Telefon No"}, f.rehber.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                Assert.Equal({"Ad Soyad", "Telefon No"}, Basliklar(f.rehber.DataGridView1))
             End Sub)
     End Sub
 

@@ -81,6 +81,11 @@ Friend Module Ortam
         Olay(tablo, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
+    ''' <summary>The headers of a grid's visible columns, in order.</summary>
+    Function Basliklar(tablo As DataGridView) As String()
+        Return tablo.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText).ToArray()
+    End Function
+
     ''' <summary>Raises a control's protected event method (OnMouseUp, OnKeyUp ...), as a user's input does.</summary>
     Sub Olay(kontrol As Control, yontem As String, e As EventArgs)
         kontrol.GetType().GetMethod(yontem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(kontrol, {e})

@@ -66,7 +66,7 @@ Public Class RezervasyonTestleri
                 f.Form1.KonumlarToolStripMenuItem.PerformClick()
                 f.konumlar.TextBox1.Text = "Havalimanı"
                 f.konumlar.Button1.PerformClick()
-                Assert.Equal({"Konum"}, f.konumlar.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                Assert.Equal({"Konum"}, Basliklar(f.konumlar.DataGridView1))
                 f.Form1.Button1.PerformClick()
                 Assert.Equal({"Havalimanı"}, f.transfer.ComboBox1.Items.Cast(Of String)())
                 f.transfer.Close()
