@@ -300,7 +300,8 @@ Public Class Form1
                 komut.Parameters.AddWithValue("?", CInt(rezervasyonid.Text))
                 Dim okuyucu As OleDbDataReader
                 okuyucu = komut.ExecuteReader
-                okuyucu.Read()
+                ' A reservation deleted since it was picked has no row, and nothing is loaded.
+                If Not okuyucu.Read() Then baglanti.Close() : Exit Sub
                 Dim telefon = okuyucu.Item("rezervasyon_telefon")
                 Dim gun = okuyucu.Item("rezervasyon_gun")
                 Dim saat = okuyucu.Item("rezervasyon_saat")
@@ -427,7 +428,8 @@ Public Class Form1
         If rezervasyonid.Text <> "" Then
             transfer.Show()
             transfer.Location = New Point(Screen.PrimaryScreen.WorkingArea.Width - transfer.Width - 20, 20)
-            transfer.txtrezid.Text = DataGridView2.CurrentRow.Cells("rezervasyon_id").Value.ToString
+            ' The id read below, not the current row, which a reload moves to the first row.
+            transfer.txtrezid.Text = rezervasyonid.Text
             If transfer.txtrezid.Text <> "" Then
                 baglanti.Open()
 
@@ -435,7 +437,8 @@ Public Class Form1
                 komut.Parameters.AddWithValue("?", CInt(rezervasyonid.Text))
                 Dim okuyucu As OleDbDataReader
                 okuyucu = komut.ExecuteReader
-                okuyucu.Read()
+                ' A reservation deleted since it was picked has no row, and nothing is loaded.
+                If Not okuyucu.Read() Then baglanti.Close() : Exit Sub
                 Dim telefon = okuyucu.Item("rezervasyon_telefon")
                 Dim gun = okuyucu.Item("rezervasyon_gun")
                 Dim saat = okuyucu.Item("rezervasyon_saat")

@@ -5,6 +5,7 @@ Public Class rezervasyonsorgula
     ''' is still open throws, so each Open needs its matching Close.
     ''' </summary>
     Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OleDb.4.0;Data Source=kayit.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+    Dim tablorezervasyonlar As New DataTable
     Private Sub DataGridview2_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DataGridView1.ColumnAdded
         ' Sorting is turned off so the grid keeps the order given by each query's ORDER BY.
         e.Column.SortMode = DataGridViewColumnSortMode.NotSortable
@@ -18,9 +19,8 @@ Public Class rezervasyonsorgula
         ' The "/" in the format is the culture's date separator, so the text sent depends on the
         ' machine's culture.
         adtr.SelectCommand.Parameters.AddWithValue("?", Label6.Text)
-        Dim table As New DataTable
-        adtr.Fill(table)
-        DataGridView1.DataSource = table
+        adtr.Fill(tablorezervasyonlar)
+        DataGridView1.DataSource = tablorezervasyonlar
         baglanti.Close()
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         ' Column lookups by name throw if the table has no such column. The id and raw timestamp
@@ -45,9 +45,9 @@ Public Class rezervasyonsorgula
         ' An empty box gives "%%", which matches every non-null phone.
         adtr.SelectCommand.Parameters.AddWithValue("?", "%" & TextBox1.Text & "%")
         adtr.SelectCommand.Parameters.AddWithValue("?", "%" & TextBox1.Text & "%")
-        Dim table As New DataTable
-        adtr.Fill(table)
-        DataGridView1.DataSource = table
+        tablorezervasyonlar.Clear()
+        adtr.Fill(tablorezervasyonlar)
+        DataGridView1.DataSource = tablorezervasyonlar
         baglanti.Close()
     End Sub
 
@@ -73,31 +73,33 @@ Public Class rezervasyonsorgula
                 Dim telefon As Object
 
                 baglanti.Open()
+                Try
+                    Dim cmd As New OleDb.OleDbCommand("SELECT  * FROM rezervasyonlar where rezervasyon_id=? ", baglanti)
+                    cmd.Parameters.AddWithValue("?", rezervasyonid.Text)
 
-                Dim cmd As New OleDb.OleDbCommand("SELECT  * FROM rezervasyonlar where rezervasyon_id=? ", baglanti)
-                cmd.Parameters.AddWithValue("?", rezervasyonid.Text)
+                    Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
 
-                Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
+                    ' A reservation deleted since it was listed has no row, and nothing is loaded.
+                    If Not dr.Read() Then Exit Sub
+                    telefon = dr("rezervasyon_telefon")
+                    tarih = dr("rezervasyon_gun")
+                    saat = dr("rezervasyon_saat")
+                    nereden = dr("rezervasyon_nereden")
+                    nereye = dr("rezervasyon_nereye")
+                    fiyat = dr("rezervasyon_fiyat")
 
-                ' If the id no longer exists, Read returns False and the field reads below throw.
-                dr.Read()
-                telefon = dr("rezervasyon_telefon")
-                tarih = dr("rezervasyon_gun")
-                saat = dr("rezervasyon_saat")
-                nereden = dr("rezervasyon_nereden")
-                nereye = dr("rezervasyon_nereye")
-                fiyat = dr("rezervasyon_fiyat")
+                    transfer.TextBox4.Text = telefon
+                    ' The phone is locked so the opened booking keeps its phone number.
+                    transfer.TextBox4.Enabled = False
 
-                transfer.TextBox4.Text = telefon
-                ' The phone is locked so the opened booking keeps its phone number.
-                transfer.TextBox4.Enabled = False
-
-                transfer.ComboBox1.Text = nereden
-                transfer.ComboBox2.Text = nereye
-                transfer.DateTimePicker1.Text = tarih
-                transfer.DateTimePicker2.Text = saat
-                transfer.TextBox1.Text = fiyat
-                baglanti.Close()
+                    transfer.ComboBox1.Text = nereden
+                    transfer.ComboBox2.Text = nereye
+                    transfer.DateTimePicker1.Text = tarih
+                    transfer.DateTimePicker2.Text = saat
+                    transfer.TextBox1.Text = fiyat
+                Finally
+                    baglanti.Close()
+                End Try
 
                 transfer.Button1.Text = "Güncelle"
             End If
@@ -122,9 +124,9 @@ Public Class rezervasyonsorgula
         baglanti.Open()
         ' Lists every reservation with no date filter, newest first.
         Dim adtr As New OleDb.OleDbDataAdapter("select *from rezervasyonlar order by rezervasyon_tarih desc ", baglanti)
-        Dim table As New DataTable
-        adtr.Fill(table)
-        DataGridView1.DataSource = table
+        tablorezervasyonlar.Clear()
+        adtr.Fill(tablorezervasyonlar)
+        DataGridView1.DataSource = tablorezervasyonlar
         baglanti.Close()
     End Sub
 
@@ -143,9 +145,9 @@ Public Class rezervasyonsorgula
                 ' show-all view.
                 Dim adtr As New OleDb.OleDbDataAdapter("select *from rezervasyonlar where rezervasyon_tarih >= ? order by rezervasyon_tarih asc ", baglanti)
                 adtr.SelectCommand.Parameters.AddWithValue("?", Label6.Text)
-                Dim table As New DataTable
-                adtr.Fill(table)
-                DataGridView1.DataSource = table
+                tablorezervasyonlar.Clear()
+                adtr.Fill(tablorezervasyonlar)
+                DataGridView1.DataSource = tablorezervasyonlar
                 baglanti.Close()
             End If
         End If

@@ -44,6 +44,20 @@ Public Class RezervasyonTestleri
                 f.Form1.Button12.PerformClick()
                 Assert.True(f.transfer.TextBox4.Enabled)
                 Assert.Equal("Kaydet", f.transfer.Button1.Text)
+                ' After the 60-second reload moves the current row, Düzelt still saves the clicked one.
+                f.transfer.Close()
+                Vt(Rezervasyon("0444", yarin.AddDays(1)))
+                f.Form1.Button11.PerformClick()
+                Tikla(f.Form1.DataGridView2, 1)
+                f.Form1.Button11.PerformClick()
+                f.Form1.Button8.PerformClick()
+                f.transfer.Button1.PerformClick()
+                Assert.Equal({"0555", "0444"}, Vt("select rezervasyon_telefon from rezervasyonlar order by rezervasyon_id").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
+                ' A reservation deleted elsewhere since the list loaded opens nothing to update.
+                Tikla(f.Form1.DataGridView2, 0)
+                Vt("delete from rezervasyonlar")
+                Olay(f.Form1.DataGridView2, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+                Assert.Equal("Kaydet", f.transfer.Button1.Text)
             End Sub)
     End Sub
 
@@ -92,6 +106,10 @@ Public Class RezervasyonTestleri
                 f.Form1.Button9.PerformClick()
                 Assert.Equal(0, f.Form1.DataGridView2.Rows.Count)
                 Assert.Equal(0, Vt("select * from rezervasyonlar").Rows.Count)
+                ' Düzelt on the deleted reservation loads nothing, and the list still reloads.
+                f.Form1.Button8.PerformClick()
+                Assert.Equal("Kaydet", f.transfer.Button1.Text)
+                f.Form1.Button11.PerformClick()
             End Sub)
     End Sub
 
@@ -120,11 +138,14 @@ Public Class RezervasyonTestleri
                 Dim f = Formlar()
                 f.Form1.Button2.PerformClick()
                 Dim s = f.rezervasyonsorgula
+                Dim sutunlar = Basliklar(s.DataGridView1)
                 Assert.Equal({"0544222", "0532111"}, Telefonlar(s.DataGridView1))
                 s.TextBox1.Text = "0532"
                 Assert.Equal({"0532111", "0532333"}, Telefonlar(s.DataGridView1))
+                Assert.Equal(sutunlar, Basliklar(s.DataGridView1))
                 s.Button3.PerformClick()
                 Assert.Equal({"0532111", "0544222", "0532333"}, Telefonlar(s.DataGridView1))
+                Assert.Equal(sutunlar, Basliklar(s.DataGridView1))
                 Assert.False(s.Button2.Enabled)
                 Tikla(s.DataGridView1, 0)
                 Assert.True(s.Button2.Enabled)
@@ -133,6 +154,7 @@ Public Class RezervasyonTestleri
                 Assert.NotNull(yanit.Metin)
                 Assert.Equal({"0544222"}, Telefonlar(s.DataGridView1))
                 Assert.Equal(2, Vt("select * from rezervasyonlar").Rows.Count)
+                Assert.Equal(sutunlar, Basliklar(s.DataGridView1))
             End Sub)
     End Sub
 
@@ -150,6 +172,12 @@ Public Class RezervasyonTestleri
                 f.transfer.Button1.PerformClick()
                 Assert.Equal("10:00", Vt("select rezervasyon_saat from rezervasyonlar").Rows(0)(0))
                 Assert.Equal("10:00", f.Form1.DataGridView2.Rows(0).Cells("rezervasyon_saat").Value)
+                ' A reservation deleted elsewhere since it was listed opens nothing, and the form still lists.
+                Vt("delete from rezervasyonlar")
+                Olay(f.rezervasyonsorgula.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+                Assert.Equal("Kaydet", f.transfer.Button1.Text)
+                f.rezervasyonsorgula.Button3.PerformClick()
+                Assert.Empty(Telefonlar(f.rezervasyonsorgula.DataGridView1))
             End Sub)
     End Sub
 End Class
