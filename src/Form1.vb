@@ -464,7 +464,8 @@ Public Class Form1
 
     Private Sub DataGridView1_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyUp
         ' This repeats the customer lookup when arrow keys move the selection. Changing TextBox3
-        ' also updates the call count through TextChanged.
+        ' also updates the call count through TextChanged. An empty call list has no current row.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         TextBox2.Text = DataGridView1.CurrentRow.Cells("cagri_no").Value.ToString
         TextBox3.Text = DataGridView1.CurrentRow.Cells("cagri_no").Value.ToString
         baglanti.Open()

@@ -25,6 +25,8 @@ Public Class CagriTestleri
     Sub SuresiBitenHesaptaCagriAlinmaz_KapanistaPortBirakilir()
         Calistir("", Sub()
                 Dim f = Formlar()
+                ' A key in the empty call list looks nothing up.
+                Olay(f.Form1.DataGridView1, "OnKeyUp", New KeyEventArgs(Keys.Down))
                 f.Portdinle.TextBox3.Text = "1"
                 ArayanNumara.Gonder("0555", 5000)
                 Bekle(Function() False, 1000)
