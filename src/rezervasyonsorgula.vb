@@ -6,7 +6,7 @@ Public Class rezervasyonsorgula
     ''' </summary>
     Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OleDb.4.0;Data Source=kayit.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
     Dim tablorezervasyonlar As New DataTable
-    Private Sub DataGridview2_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DataGridView1.ColumnAdded
+    Private Sub DataGridView1_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DataGridView1.ColumnAdded
         ' Sorting is turned off so the grid keeps the order given by each query's ORDER BY.
         e.Column.SortMode = DataGridViewColumnSortMode.NotSortable
     End Sub
