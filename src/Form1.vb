@@ -13,7 +13,7 @@ Public Class Form1
     ''' Every column the binding creates comes through here, so header clicks never re-sort the rows
     ''' away from the query's date order.
     ''' </summary>
-    Private Sub DataGridview2_ColumnAdded(sender As Object, e As DataGridViewColumnEventArgs) Handles DataGridView2.ColumnAdded
+    Private Sub DataGridView2_ColumnAdded(sender As Object, e As DataGridViewColumnEventArgs) Handles DataGridView2.ColumnAdded
         e.Column.SortMode = DataGridViewColumnSortMode.NotSortable
     End Sub
 
@@ -31,7 +31,7 @@ Public Class Form1
         Call rezervasyonlistele()
         ' This re-enables sorting on column 2 only, by code, after the column was made NotSortable
         ' on creation.
-        Me.DataGridView2.Columns(2).SortMode = (DataGridViewColumnSortMode.Programmatic)
+        Me.DataGridView2.Columns(2).SortMode = DataGridViewColumnSortMode.Programmatic
         Me.DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         ' Hidden columns keep their values, and rezervasyon_id is still read by name from the
@@ -308,7 +308,7 @@ Public Class Form1
                 Dim nereden = okuyucu.Item("rezervasyon_nereden")
                 Dim nereye = okuyucu.Item("rezervasyon_nereye")
                 Dim fiyat = okuyucu.Item("rezervasyon_fiyat")
-                transfer.TextBox4.Text = (telefon)
+                transfer.TextBox4.Text = telefon
                 ' In edit mode the phone number is locked, so the booking keeps its number.
                 transfer.TextBox4.Enabled = False
                 transfer.ComboBox1.Text = nereden
@@ -360,19 +360,13 @@ Public Class Form1
 
         Dim searchText As String = txtara.Text.Trim().ToUpper()
 
-        Dim lastFoundCellRowIndex As Integer = -1
-
         For i = 0 To DataGridView2.Rows.Count - 1
             For Each row As DataGridViewRow In DataGridView2.Rows
                 For Each cell As DataGridViewCell In DataGridView2.Rows(i).Cells
                     If Not (cell.Value Is Nothing) Then
                         If cell.Value.ToString().ToUpper() = searchText Then
                             cell.Style.BackColor = Color.Yellow
-                            Dim rowno As Integer = cell.RowIndex
-
-
-                            DataGridView2.Rows(rowno).DefaultCellStyle.BackColor = Color.Yellow
-                            lastFoundCellRowIndex = 0
+                            DataGridView2.Rows(cell.RowIndex).DefaultCellStyle.BackColor = Color.Yellow
                             Exit For
                         End If
                     End If
@@ -445,7 +439,7 @@ Public Class Form1
                 Dim nereden = okuyucu.Item("rezervasyon_nereden")
                 Dim nereye = okuyucu.Item("rezervasyon_nereye")
                 Dim fiyat = okuyucu.Item("rezervasyon_fiyat")
-                transfer.TextBox4.Text = (telefon)
+                transfer.TextBox4.Text = telefon
                 transfer.TextBox4.Enabled = False
                 transfer.ComboBox1.Text = nereden
                 transfer.ComboBox2.Text = nereye
